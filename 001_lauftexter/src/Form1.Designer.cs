@@ -1,7 +1,7 @@
 using System;
 using System.IO.Ports;
 using System.Windows.Forms;
-using lauftexter.My;
+using VeldeTra.My;
 
 namespace lauftexter
 {

@@ -6,7 +6,7 @@ using System.Threading;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
-using lauftexter.My;
+using VeldeTra.My;
 
 namespace lauftexter
 {

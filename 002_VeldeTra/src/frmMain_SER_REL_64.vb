@@ -1,0 +1,3 @@
+Public Class frmMain_SER_REL_64
+
+End Class
