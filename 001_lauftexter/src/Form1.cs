@@ -126,8 +126,6 @@ namespace lauftexter
 				SerialPort1.DataBits = Conversions.ToInteger(ComboBox4.Text);
 				SerialPort1.Parity = (Parity)Conversions.ToInteger(Enum.Parse(typeof(Parity), ComboBox3.Text));
 				SerialPort1.StopBits = (StopBits)Conversions.ToInteger(Enum.Parse(typeof(StopBits), ComboBox5.Text));
-				// A threshold of 1 raises DataReceived as soon as any byte arrives.
-				SerialPort1.ReceivedBytesThreshold = 1;
 				SerialPort1.WriteTimeout = 1000;
 				// -1 means reads never time out.
 				SerialPort1.ReadTimeout = -1;
