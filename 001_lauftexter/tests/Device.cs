@@ -48,12 +48,8 @@ namespace lauftexter.Tests
 			}
 		}
 
-		public string Answer(string expected)
-		{
-			Wait(() => answered.Length >= expected.Length);
-			lock (received)
-				return answered.ToString();
-		}
+		// Waits until the stand-in has logged an answer of the expected length.
+		public void WaitForAnswer(string expected) => Wait(() => answered.Length >= expected.Length);
 
 		private static void Wait(Func<bool> done)
 		{

@@ -103,7 +103,7 @@ namespace lauftexter.Tests
 			form.Button7.PerformClick();
 			Assert.That(form.TextBox1.Text, Is.Empty);
 			Assert.That(device.Take("|Laufµ"), Is.EqualTo("|Laufµ"));
-			device.Answer("Lauf");
+			device.WaitForAnswer("Lauf");
 			// Mono never raises DataReceived: the test calls the handler that the event would.
 			typeof(Form1).GetMethod("SerialPort1_DataReceived", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(form, new object[] { form.SerialPort1, null });
 			Assert.That(form.TextBox1.Text, Is.EqualTo("Lauf"));
