@@ -79,11 +79,16 @@ namespace lauftexter
 				char[] array2 = array;
 				foreach (char c in array2)
 				{
+					if (!SerialPort1.IsOpen)
+					{
+						break;
+					}
 					SerialPort1.Write(Conversions.ToString(c));
 					ProgressBar1.Value = checked(ProgressBar1.Value + 1);
 					// DoEvents keeps the form painting and the progress bar moving during the send
 					// loop, but it also lets other clicks run in the middle of it; disabling
-					// Button2 keeps this handler from being entered again.
+					// Button2 keeps this handler from being entered again, and a click that closes
+					// the port or the form ends the send before the next character.
 					Application.DoEvents();
 					// Characters go out one at a time with a 10 ms pause, so a 100-character text
 					// takes at least about one second.
@@ -244,6 +249,10 @@ namespace lauftexter
 				char[] array = chars;
 				foreach (char c in array)
 				{
+					if (!SerialPort1.IsOpen)
+					{
+						break;
+					}
 					SerialPort1.Write(Conversions.ToString(c));
 					Application.DoEvents();
 					Thread.Sleep(10);

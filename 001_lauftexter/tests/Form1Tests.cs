@@ -134,6 +134,28 @@ namespace lauftexter.Tests
 		}
 
 		[Test]
+		public void ClosingPortWhileSending_EndsTheSend()
+		{
+			form.TextBox1.Text = "Laufschrift";
+			SendWhilePortCloses(form.Button2.PerformClick);
+			Assert.That(form.Button2.Enabled && !form.SerialPort1.IsOpen, Is.True);
+			SendWhilePortCloses(() => Raise(form.TrackBar1, "OnMouseUp", new MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)));
+			Assert.That(form.SerialPort1.IsOpen, Is.False);
+		}
+
+		// A timer clicks "Port schließen" in the DoEvents of the send loop.
+		private void SendWhilePortCloses(Action send)
+		{
+			OpenPort();
+			using (var timer = new System.Windows.Forms.Timer { Interval = 1 })
+			{
+				timer.Tick += (sender, e) => { timer.Stop(); form.Button4.PerformClick(); };
+				timer.Start();
+				send();
+			}
+		}
+
+		[Test]
 		public void TextfeldLoeschen_ClearsTextAndCount()
 		{
 			form.TextBox1.Text = "abc";
