@@ -204,9 +204,9 @@ namespace lauftexter
 		{
 			string received = SerialPort1.ReadExisting();
 			// ReadExisting runs on the serial port's worker thread; the text box may only be
-			// touched on the UI thread, hence Invoke. Invoke blocks until the UI thread runs the
-			// delegate, so a UI thread stuck in a blocking wait would stall here.
-			Invoke((MethodInvoker)delegate
+			// touched on the UI thread, hence BeginInvoke. It does not wait for the UI thread,
+			// which may itself wait for this thread while it closes the port.
+			BeginInvoke((MethodInvoker)delegate
 			{
 				TextBox1.Text = TextBox1.Text + received;
 			});

@@ -104,8 +104,12 @@ namespace lauftexter.Tests
 			Assert.That(form.TextBox1.Text, Is.Empty);
 			Assert.That(device.Take("|Laufµ"), Is.EqualTo("|Laufµ"));
 			device.WaitForAnswer("Lauf");
-			// Mono never raises DataReceived: the test calls the handler that the event would.
-			typeof(Form1).GetMethod("SerialPort1_DataReceived", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(form, new object[] { form.SerialPort1, null });
+			// Mono never raises DataReceived: the test calls the handler on a thread of its own, as
+			// the event would, and waits for that thread as closing the port does.
+			var receiver = new Thread(() => typeof(Form1).GetMethod("SerialPort1_DataReceived", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(form, new object[] { form.SerialPort1, null })) { IsBackground = true };
+			receiver.Start();
+			Assert.That(receiver.Join(5000), Is.True);
+			Application.DoEvents();
 			Assert.That(form.TextBox1.Text, Is.EqualTo("Lauf"));
 		}
 
