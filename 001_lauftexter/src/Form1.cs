@@ -104,16 +104,26 @@ namespace lauftexter
 
 		private void cmdSpeichern_Click(object sender, EventArgs e)
 		{
-			MySettingsProperty.Settings.setcomport = ComboBox1.Text;
-			MySettingsProperty.Settings.setbautrate = Conversions.ToInteger(ComboBox2.Text);
-			// Enum.Parse turns the stored member name, such as "None", back into the Parity value,
-			// and the cast keeps that number for saving.
-			MySettingsProperty.Settings.setparity = (Parity)Conversions.ToInteger(Enum.Parse(typeof(Parity), ComboBox3.Text));
-			MySettingsProperty.Settings.setdatabits = Conversions.ToInteger(ComboBox4.Text);
-			MySettingsProperty.Settings.setstopbits = (StopBits)Conversions.ToInteger(Enum.Parse(typeof(StopBits), ComboBox5.Text));
-			MySettingsProperty.Settings.Save();
-			// The port is reopened at once, so the new settings apply immediately.
-			port_oeffnen();
+			try
+			{
+				MySettingsProperty.Settings.setcomport = ComboBox1.Text;
+				MySettingsProperty.Settings.setbautrate = Conversions.ToInteger(ComboBox2.Text);
+				// Enum.Parse turns the stored member name, such as "None", back into the Parity value,
+				// and the cast keeps that number for saving.
+				MySettingsProperty.Settings.setparity = (Parity)Conversions.ToInteger(Enum.Parse(typeof(Parity), ComboBox3.Text));
+				MySettingsProperty.Settings.setdatabits = Conversions.ToInteger(ComboBox4.Text);
+				MySettingsProperty.Settings.setstopbits = (StopBits)Conversions.ToInteger(Enum.Parse(typeof(StopBits), ComboBox5.Text));
+				MySettingsProperty.Settings.Save();
+				// The port is reopened at once, so the new settings apply immediately.
+				port_oeffnen();
+			}
+			catch (Exception ex)
+			{
+				ProjectData.SetProjectError(ex);
+				Exception ex2 = ex;
+				Interaction.MsgBox(ex2.Message, MsgBoxStyle.OkOnly);
+				ProjectData.ClearProjectError();
+			}
 		}
 
 		public void port_oeffnen()

@@ -65,6 +65,10 @@ namespace lauftexter.Tests
 			Assert.That(MySettingsProperty.Settings.setdatabits, Is.EqualTo(8));
 			Assert.That(MySettingsProperty.Settings.setstopbits, Is.EqualTo(StopBits.One));
 			Assert.That(form.SerialPort1.IsOpen && form.SerialPort1.BaudRate == 19200, Is.True);
+			// At a first start no baud rate is chosen: the error shows in a message box.
+			form.ComboBox2.SelectedIndex = -1;
+			WhileTimerTicks(() => Application.OpenForms[Application.OpenForms.Count - 1].Close(), form.cmdSpeichern.PerformClick);
+			Assert.That(Application.OpenForms.Count, Is.EqualTo(1));
 		}
 
 		[Test]
@@ -141,21 +145,23 @@ namespace lauftexter.Tests
 		public void ClosingPortWhileSending_EndsTheSend()
 		{
 			form.TextBox1.Text = "Laufschrift";
-			SendWhilePortCloses(form.Button2.PerformClick);
+			OpenPort();
+			WhileTimerTicks(form.Button4.PerformClick, form.Button2.PerformClick);
 			Assert.That(form.Button2.Enabled && !form.SerialPort1.IsOpen, Is.True);
-			SendWhilePortCloses(() => Raise(form.TrackBar1, "OnMouseUp", new MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)));
+			OpenPort();
+			WhileTimerTicks(form.Button4.PerformClick, () => Raise(form.TrackBar1, "OnMouseUp", new MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)));
 			Assert.That(form.SerialPort1.IsOpen, Is.False);
 		}
 
-		// A timer clicks "Port schließen" in the DoEvents of the send loop.
-		private void SendWhilePortCloses(Action send)
+		// Runs action while a timer does tick once, in the message loop that action runs (the
+		// DoEvents of a send loop, or a message box).
+		private static void WhileTimerTicks(Action tick, Action action)
 		{
-			OpenPort();
 			using (var timer = new System.Windows.Forms.Timer { Interval = 1 })
 			{
-				timer.Tick += (sender, e) => { timer.Stop(); form.Button4.PerformClick(); };
+				timer.Tick += (sender, e) => { timer.Stop(); tick(); };
 				timer.Start();
-				send();
+				action();
 			}
 		}
 
