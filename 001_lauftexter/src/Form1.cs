@@ -39,10 +39,8 @@ namespace lauftexter
 			// The saved port name was placed in the box first; the list is then refilled from the
 			// ports present now, and the saved name is kept only if it is still among them.
 			ComboBox1.Items.Clear();
-			string item = default(string);
-			foreach (string item2 in SerialPort.GetPortNames())
+			foreach (string item in SerialPort.GetPortNames())
 			{
-				item = item2;
 				ComboBox1.Items.Add(item);
 			}
 			if (ComboBox1.Items.Contains(MySettingsProperty.Settings.setcomport))
@@ -120,8 +118,7 @@ namespace lauftexter
 			catch (Exception ex)
 			{
 				ProjectData.SetProjectError(ex);
-				Exception ex2 = ex;
-				Interaction.MsgBox(ex2.Message, MsgBoxStyle.OkOnly);
+				Interaction.MsgBox(ex.Message, MsgBoxStyle.OkOnly);
 				ProjectData.ClearProjectError();
 			}
 		}
@@ -155,8 +152,7 @@ namespace lauftexter
 			catch (Exception ex)
 			{
 				ProjectData.SetProjectError(ex);
-				Exception ex2 = ex;
-				Interaction.MsgBox(ex2.Message, MsgBoxStyle.OkOnly);
+				Interaction.MsgBox(ex.Message, MsgBoxStyle.OkOnly);
 				LEDaus.Visible = true;
 				ProjectData.ClearProjectError();
 			}
@@ -176,8 +172,7 @@ namespace lauftexter
 			catch (Exception ex)
 			{
 				ProjectData.SetProjectError(ex);
-				Exception ex2 = ex;
-				Interaction.MsgBox(ex2.Message, MsgBoxStyle.OkOnly);
+				Interaction.MsgBox(ex.Message, MsgBoxStyle.OkOnly);
 				LEDaus.Visible = false;
 				ProjectData.ClearProjectError();
 			}
