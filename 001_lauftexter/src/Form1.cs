@@ -106,11 +106,10 @@ namespace lauftexter
 			{
 				MySettingsProperty.Settings.setcomport = ComboBox1.Text;
 				MySettingsProperty.Settings.setbautrate = Conversions.ToInteger(ComboBox2.Text);
-				// Enum.Parse turns the stored member name, such as "None", back into the Parity value,
-				// and the cast keeps that number for saving.
-				MySettingsProperty.Settings.setparity = (Parity)Conversions.ToInteger(Enum.Parse(typeof(Parity), ComboBox3.Text));
+				// Enum.Parse turns the stored member name, such as "None", back into the Parity value.
+				MySettingsProperty.Settings.setparity = (Parity)Enum.Parse(typeof(Parity), ComboBox3.Text);
 				MySettingsProperty.Settings.setdatabits = Conversions.ToInteger(ComboBox4.Text);
-				MySettingsProperty.Settings.setstopbits = (StopBits)Conversions.ToInteger(Enum.Parse(typeof(StopBits), ComboBox5.Text));
+				MySettingsProperty.Settings.setstopbits = (StopBits)Enum.Parse(typeof(StopBits), ComboBox5.Text);
 				MySettingsProperty.Settings.Save();
 				// The port is reopened at once, so the new settings apply immediately.
 				port_oeffnen();
@@ -136,8 +135,8 @@ namespace lauftexter
 				SerialPort1.PortName = MySettingsProperty.Settings.setcomport;
 				SerialPort1.BaudRate = Conversions.ToInteger(ComboBox2.Text);
 				SerialPort1.DataBits = Conversions.ToInteger(ComboBox4.Text);
-				SerialPort1.Parity = (Parity)Conversions.ToInteger(Enum.Parse(typeof(Parity), ComboBox3.Text));
-				SerialPort1.StopBits = (StopBits)Conversions.ToInteger(Enum.Parse(typeof(StopBits), ComboBox5.Text));
+				SerialPort1.Parity = (Parity)Enum.Parse(typeof(Parity), ComboBox3.Text);
+				SerialPort1.StopBits = (StopBits)Enum.Parse(typeof(StopBits), ComboBox5.Text);
 				SerialPort1.WriteTimeout = 1000;
 				// -1 means reads never time out.
 				SerialPort1.ReadTimeout = -1;
