@@ -63,7 +63,7 @@ namespace lauftexter
 
 		private void Button2_Click(object sender, EventArgs e)
 		{
-			char[] array = TextBox1.Text.ToCharArray();
+			char[] chars = TextBox1.Text.ToCharArray();
 			// The bar's maximum equals the character count, so each written character advances it
 			// by one and the last one fills it.
 			ProgressBar1.Maximum = TextBox1.TextLength;
@@ -74,15 +74,14 @@ namespace lauftexter
 				// The text is preceded by "|", the same single character that Button6 sends on its
 				// own to clear the display.
 				SerialPort1.Write("|");
-				char[] array2 = array;
-				foreach (char c in array2)
+				foreach (char c in chars)
 				{
 					if (!SerialPort1.IsOpen)
 					{
 						break;
 					}
 					SerialPort1.Write(Conversions.ToString(c));
-					ProgressBar1.Value = checked(ProgressBar1.Value + 1);
+					ProgressBar1.Value = ProgressBar1.Value + 1;
 					// DoEvents keeps the form painting and the progress bar moving during the send
 					// loop, but it also lets other clicks run in the middle of it; disabling
 					// Button2 keeps this handler from being entered again, and a click that closes
@@ -247,11 +246,10 @@ namespace lauftexter
 			// The slider runs from 5 to 50, so the value sent is 500 to 5000; at 10 it sends
 			// "#1000$", one character every 10 ms.
 			string s = Conversions.ToString(TrackBar1.Value * 100);
-			char[] chars = Conversions.ToCharArrayRankOne("#" + new string(s.ToCharArray()) + "$");
+			char[] chars = Conversions.ToCharArrayRankOne("#" + s + "$");
 			if (SerialPort1.IsOpen)
 			{
-				char[] array = chars;
-				foreach (char c in array)
+				foreach (char c in chars)
 				{
 					if (!SerialPort1.IsOpen)
 					{
