@@ -1,6 +1,5 @@
 using System;
 using System.IO.Ports;
-using System.Runtime.CompilerServices;
 using System.Text;
 using System.Threading;
 using System.Windows.Forms;
@@ -26,7 +25,6 @@ namespace lauftexter
 			SerialPort1.Encoding = Encoding.GetEncoding("Windows-1252");
 		}
 
-		[MethodImpl(MethodImplOptions.NoInlining | MethodImplOptions.NoOptimization)]
 		private void Form1_Load(object sender, EventArgs e)
 		{
 			ComboBox3.DataSource = Enum.GetNames(typeof(Parity));
